@@ -154,6 +154,26 @@ Partial Public Class DisplayGradeII
 
     End Sub
     Private Sub UBSaveRecords_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UBSaveRecords.Click
+
+        Dim RowIndex As Long
+        Dim RecNum As Long
+
+        ' Each listed row, as edited in the grid, is written back to the record its column 8 names.
+        For RowIndex = 0 To UDSGradeInfo.Rows.Count - 1
+
+            RecNum = UDSGradeInfo.Rows(RowIndex).GetCellValue(8)
+
+            DBGraRecord.GRRecordType = UDSGradeInfo.Rows(RowIndex).GetCellValue(0)
+            DBGraRecord.GRSide = UDSGradeInfo.Rows(RowIndex).GetCellValue(1)
+            DBGraRecord.GRCategory = UDSGradeInfo.Rows(RowIndex).GetCellValue(2)
+            DBGraRecord.GRMainTypeDenomination = UDSGradeInfo.Rows(RowIndex).GetCellValue(3)
+            DBGraRecord.GRText = UDSGradeInfo.Rows(RowIndex).GetCellValue(4)
+            DBGraRecord.GRGrade = UDSGradeInfo.Rows(RowIndex).GetCellValue(5)
+            DBGraRecord.GRGradeCompare = UDSGradeInfo.Rows(RowIndex).GetCellValue(6)
+            DBGraRecord.GRFileName = UDSGradeInfo.Rows(RowIndex).GetCellValue(7)
+            DBGradeText.DBFilePut(RecNum, DBGraRecord)
+
+        Next RowIndex
     End Sub
     Private Sub UBModifyRecord_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UBModifyRecord.Click
 
@@ -293,19 +313,18 @@ Partial Public Class DisplayGradeII
 
         Try
 
-            ' Only second-level nodes under the first root are searched. Keys are compared trimmed
+            ' The coin types are the children of each root (a category). Keys are compared trimmed
             ' and case-insensitive, and the first match wins.
             If MyStartType <> "" Then
                 Me.Text = MyStartType
-                For t = 0 To Me.UltraTree1.Nodes(0).Nodes.Count - 1
-                    For i = 0 To Me.UltraTree1.Nodes(0).Nodes(t).Nodes.Count - 1
+                For t = 0 To Me.UltraTree1.Nodes.Count - 1
+                    For i = 0 To Me.UltraTree1.Nodes(t).Nodes.Count - 1
 
-                        If Trim(UCase(Me.UltraTree1.Nodes(0).Nodes(t).Nodes(i).Key)) = Trim(UCase(MyStartType)) Then
-                            Me.UltraTree1.Nodes(0).Expanded = True
+                        If Trim(UCase(Me.UltraTree1.Nodes(t).Nodes(i).Key)) = Trim(UCase(MyStartType)) Then
+                            Me.UltraTree1.Nodes(t).Expanded = True
 
-                            UltraTree1.Nodes(0).Nodes(t).Expanded = True
-                            UltraTree1.ActiveNode = UltraTree1.Nodes(0).Nodes(t).Nodes(i)
-                            UltraTree1.Nodes(0).Nodes(t).Nodes(i).Selected = True
+                            UltraTree1.ActiveNode = UltraTree1.Nodes(t).Nodes(i)
+                            UltraTree1.Nodes(t).Nodes(i).Selected = True
                             Exit Sub
                         End If
                     Next i
