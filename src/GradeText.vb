@@ -21,7 +21,7 @@ Namespace Global.GradeText
             Public DBNumRecords As Long
         End Structure
 
-        Public Const FileName As String = "GradeText.dat"
+        Private Const FileName As String = "GradeText.dat"
 
         Public MainDir As String
         Public DBInfo As DBInformation

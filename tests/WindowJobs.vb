@@ -8,7 +8,7 @@ Public Class WindowJobs
     Public Sub OpenWindowOpensBothDatabasesOnObverse()
         Dim MainDir As String = NewMainDir()
         Using Grader = Open(MainDir)
-            Assert.True(File.Exists(MainDir & "bint\" & GradeText.GradeText.FileName))
+            Assert.True(File.Exists(MainDir & "bint\GradeText.dat"))
             Assert.Equal(0, Grader.UOptSide.CheckedIndex)
             Assert.True(Grader.UltraTree1.Nodes(0).Expanded)
         End Using
