@@ -21,11 +21,11 @@ Partial Public Class DisplayGradeII
             NewDBGradeText.DB_GradeTextInit()     'init the database for the type of money being graded
             UOptSide.Value = 0
             LastSelectedPic = ""
-            ' Errors here are swallowed so the form still opens even if a database or the tree
+            ' Errors here are shown, and the form still opens even if a database or the tree
             ' cannot be set up.
             UltraTree1.Nodes.Item(0).Expanded = True
         Catch ex As Exception
-
+            errDG.DisplayMsg(1, 1)
         End Try
 
         'by doing the following code, this should load the grading text from the  previous form, i don't like the way it is passing the variables but still trying to work it out
@@ -142,7 +142,8 @@ Partial Public Class DisplayGradeII
 
         Try
             ' Copies the clicked thumbnail to the clipboard. The file load further down then
-            ' replaces the left pane image.
+            ' replaces the left pane image; the one it loaded last time is released here.
+            If TypeOf UPBGalLeft.Image Is Image Then UPBGalLeft.Image.Dispose()
             UPBGalLeft.Image = sender.Image
             Clipboard.SetDataObject(UPBGalLeft.Image)
         Catch ex As Exception
@@ -257,8 +258,9 @@ Partial Public Class DisplayGradeII
                 UPBGalLeft.Image = ""
             End Try
             ' Loaded in its own Try so a missing or unreadable comparison picture does not clear
-            ' the left pane.
+            ' the left pane. The picture loaded last time is released first.
             Try
+                If TypeOf UPBGalRight.Image Is Image Then UPBGalRight.Image.Dispose()
                 If UOptSide.Value = 0 Then
                     If FileExists(MainDir & "binp\o" & SelectedCoinPic & RightCompareGrade & ".jpg") Then
                         UPBGalRight.Image = Image.FromFile(MainDir & "binp\o" & SelectedCoinPic & RightCompareGrade & ".jpg")

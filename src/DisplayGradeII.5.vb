@@ -134,23 +134,24 @@ Partial Public Class DisplayGradeII
     End Sub
     Private Sub UGAdminRows_SelectRow(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.AfterSelectChangeEventArgs) Handles UGAdminRows.AfterSelectChange
 
-        ' This index is into UDSGradeInfo and is later used by modify and delete.
-        SelectedAdminRow = UGAdminRows.ActiveRow.Index
+        ' ListIndex is the row's position in UDSGradeInfo, whatever the grid's sort order; modify
+        ' and delete use it later.
+        SelectedAdminRow = UGAdminRows.ActiveRow.ListIndex
 
-        UTERecType.Text = UDSGradeInfo.Rows(UGAdminRows.ActiveRow.Index).GetCellValue(0)
+        UTERecType.Text = UDSGradeInfo.Rows(UGAdminRows.ActiveRow.ListIndex).GetCellValue(0)
 
         ' Any side value other than "Reverse" selects option 0.
-        If Trim(UDSGradeInfo.Rows(UGAdminRows.ActiveRow.Index).GetCellValue(1)) = "Reverse" Then
+        If Trim(UDSGradeInfo.Rows(UGAdminRows.ActiveRow.ListIndex).GetCellValue(1)) = "Reverse" Then
             OptSide.CheckedIndex = 1
         Else
             OptSide.CheckedIndex = 0
         End If
-        UTECategory.Text = UDSGradeInfo.Rows(UGAdminRows.ActiveRow.Index).GetCellValue(2)
-        UTETypeDenom.Text = UDSGradeInfo.Rows(UGAdminRows.ActiveRow.Index).GetCellValue(3)
-        UTEGradeText.Text = UDSGradeInfo.Rows(UGAdminRows.ActiveRow.Index).GetCellValue(4)
-        UCEGrade.Text = UDSGradeInfo.Rows(UGAdminRows.ActiveRow.Index).GetCellValue(5)
-        UCEGradeCompare.Text = UDSGradeInfo.Rows(UGAdminRows.ActiveRow.Index).GetCellValue(6)
-        UTEFileName.Text = UDSGradeInfo.Rows(UGAdminRows.ActiveRow.Index).GetCellValue(7)
+        UTECategory.Text = UDSGradeInfo.Rows(UGAdminRows.ActiveRow.ListIndex).GetCellValue(2)
+        UTETypeDenom.Text = UDSGradeInfo.Rows(UGAdminRows.ActiveRow.ListIndex).GetCellValue(3)
+        UTEGradeText.Text = UDSGradeInfo.Rows(UGAdminRows.ActiveRow.ListIndex).GetCellValue(4)
+        UCEGrade.Text = UDSGradeInfo.Rows(UGAdminRows.ActiveRow.ListIndex).GetCellValue(5)
+        UCEGradeCompare.Text = UDSGradeInfo.Rows(UGAdminRows.ActiveRow.ListIndex).GetCellValue(6)
+        UTEFileName.Text = UDSGradeInfo.Rows(UGAdminRows.ActiveRow.ListIndex).GetCellValue(7)
 
     End Sub
     Private Sub UBSaveRecords_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UBSaveRecords.Click
@@ -223,12 +224,13 @@ Partial Public Class DisplayGradeII
         Dim RowIndex As Long
 
         ' Every listed row is rewritten to the current category and type and then appended as a
-        ' new record. Column 8 still holds the position of the original record, so a later modify
-        ' or delete on these rows acts on the original.
+        ' new record. Column 8 then holds the position of the new record, so a later modify or
+        ' delete on these rows acts on the copy.
         For RowIndex = 0 To UDSGradeInfo.Rows.Count - 1
 
             UDSGradeInfo.Rows(RowIndex).SetCellValue(2, UTECategory.Text)
             UDSGradeInfo.Rows(RowIndex).SetCellValue(3, UTETypeDenom.Text)
+            UDSGradeInfo.Rows(RowIndex).SetCellValue(8, DBGradeText.DBInfo.DBNumRecords)
 
             DBGraRecord.GRRecordType = UDSGradeInfo.Rows(RowIndex).GetCellValue(0)
             DBGraRecord.GRSide = UDSGradeInfo.Rows(RowIndex).GetCellValue(1)
@@ -293,6 +295,7 @@ Partial Public Class DisplayGradeII
 
                 DBGradeText.DeleteRec(RecNum)
                 UDSGradeInfo.Rows.RemoveAt(SelectedAdminRow)
+                SelectedAdminRow = -1
 
                 'Change record # in grid in case of sort
                 For Index = 0 To UDSGradeInfo.Rows.Count - 1

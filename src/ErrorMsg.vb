@@ -9,7 +9,8 @@ Namespace Global.ErrorMsg
         Public Sub DisplayMsg(ByVal MsgNum As Short, ByVal MsgType As Short)
             Dim Icon As MessageBoxIcon = MessageBoxIcon.Warning
             If MsgType = 1 Then Icon = MessageBoxIcon.Error
-            MessageBox.Show("Error " & MsgNum & ": the window could not arrange its pictures.", "Grading Assistant", MessageBoxButtons.OK, Icon)
+            Dim Texts() As String = {"", "the grade-text database could not be opened.", "the window could not arrange its pictures."}
+            MessageBox.Show("Error " & MsgNum & ": " & Texts(MsgNum), "Grading Assistant", MessageBoxButtons.OK, Icon)
         End Sub
     End Class
 End Namespace

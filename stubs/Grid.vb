@@ -54,19 +54,22 @@ Namespace Infragistics.Win.UltraWinGrid
             Next
             _selectedRows = selected
             If newlySelected Is Nothing Then Return
-            ' The index is the row's position in the data source, whatever the grid's sort order.
+            ' Index is the row's position in the grid, in its sort order; ListIndex its position in
+            ' the data source.
             Dim view = TryCast(newlySelected.DataBoundItem, DataRowView)
-            _ActiveRow = New UltraGridRow(If(view Is Nothing, newlySelected.Index, view.Row.Table.Rows.IndexOf(view.Row)))
+            _ActiveRow = New UltraGridRow(newlySelected.Index, If(view Is Nothing, newlySelected.Index, view.Row.Table.Rows.IndexOf(view.Row)))
             RaiseEvent AfterSelectChange(Me, New AfterSelectChangeEventArgs)
         End Sub
     End Class
 
     Public Class UltraGridRow
-        Friend Sub New(index As Integer)
+        Friend Sub New(index As Integer, listIndex As Integer)
             Me.Index = index
+            Me.ListIndex = listIndex
         End Sub
 
         Public ReadOnly Property Index As Integer
+        Public ReadOnly Property ListIndex As Integer
     End Class
 
     Public Class AfterSelectChangeEventArgs

@@ -125,6 +125,10 @@ Public Class WindowJobs
             Assert.Equal(1, Grader.OptSide.CheckedIndex)
             Assert.Equal("second", Trim(Grader.UTEGradeText.Text))
             Assert.Equal("EF", Trim(Grader.UCEGradeCompare.Text))
+            ' A user's click on the text column's header turns the grid's order around.
+            Grader.UGAdminRows.Sort(Grader.UGAdminRows.Columns(4), System.ComponentModel.ListSortDirection.Descending)
+            Grader.UGAdminRows.Rows(1).Selected = True
+            Assert.Equal("first", Trim(Grader.UTEGradeText.Text))
         End Using
     End Sub
 
@@ -172,6 +176,8 @@ Public Class WindowJobs
             Assert.Equal({"second"}, GridColumn(Grader, 4))
             Assert.Equal({"5"}, GridColumn(Grader, 8))
             Assert.Equal({"", "", "", "", "other", "second"}, StoredTexts(MainDir))
+            Grader.UBDeleteRecord.PerformClick()
+            Assert.Equal({"", "", "", "", "other", "second"}, StoredTexts(MainDir))
         End Using
     End Sub
 
@@ -181,10 +187,13 @@ Public Class WindowJobs
         Using Grader = ListedMorgan(MainDir)
             Grader.UTETypeDenom.Text = "Dollar-Peace"
             Grader.UBDuplicate.PerformClick()
+            Grader.UGAdminRows.Rows(1).Selected = True
+            Grader.UTEGradeText.Text = "copy changed"
+            Grader.UBModifyRecord.PerformClick()
             Grader.UBGetRecords.PerformClick()
             Assert.Equal({"first", "second"}, GridColumn(Grader, 4))
             Assert.Equal({"Dollar-Morgan", "Dollar-Morgan"}, GridColumn(Grader, 3))
-            Assert.Equal({"", "", "", "", "first", "other", "second", "first", "second"}, StoredTexts(MainDir))
+            Assert.Equal({"", "", "", "", "first", "other", "second", "first", "copy changed"}, StoredTexts(MainDir))
             Assert.Equal({"", "", "", "", "Dollar-Morgan", "Dollar-Peace", "Dollar-Morgan", "Dollar-Peace", "Dollar-Peace"}, Stored(MainDir).ConvertAll(Function(Rec) Trim(Rec.GRMainTypeDenomination)))
         End Using
     End Sub
