@@ -33,25 +33,25 @@ Partial Public Class DisplayGradeII
             ' An empty StartType means the caller asked for no preselection, and the tree stays as
             ' loaded.
             If MyStartType <> "" Then
-                Dim z0 As Integer
-                Dim str0, myType, mydisplay As String
-                Dim sh0, sd0 As Short
-                For z0 = 0 To UDSTypeConversion.Rows.Count - 1
-                    str0 = UDSTypeConversion.Rows(z0).GetCellValue(1)
-                    If str0 = MyStartType Then
-                        myType = UDSTypeConversion.Rows(z0).GetCellValue(2)
-                        ' Column 1 holds the caller's start type, column 2 the title text and
+                Dim RowIndex As Integer
+                Dim CallerType, Category, TypeKey As String
+                Dim TypeIndex, CategoryIndex As Short
+                For RowIndex = 0 To UDSTypeConversion.Rows.Count - 1
+                    CallerType = UDSTypeConversion.Rows(RowIndex).GetCellValue(1)
+                    If CallerType = MyStartType Then
+                        Category = UDSTypeConversion.Rows(RowIndex).GetCellValue(2)
+                        ' Column 1 holds the caller's start type, column 2 its category and
                         ' column 3 the tree node key.
-                        mydisplay = LCase(UDSTypeConversion.Rows(z0).GetCellValue(3))
-                        Me.Text = myType & ":" & mydisplay
-                        For sd0 = 0 To UltraTree1.Nodes.Count - 1
-                            For sh0 = 0 To UltraTree1.Nodes.Item(sd0).Nodes.Count - 1
-                                If Trim(UCase(UltraTree1.Nodes.Item(sd0).Nodes.Item(sh0).Key)) = Trim(UCase(mydisplay)) Then
-                                    UltraTree1.Nodes.Item(sd0).Expanded = True
-                                    UltraTree1.ActiveNode = UltraTree1.Nodes.Item(sd0).Nodes.Item(sh0)
-                                    UltraTree1.Nodes.Item(sd0).Nodes.Item(sh0).Selected = True
-                                    ' Stops at the first node whose key matches the display
-                                    ' column; the match ignores case and surrounding spaces.
+                        TypeKey = LCase(UDSTypeConversion.Rows(RowIndex).GetCellValue(3))
+                        Me.Text = Category & ":" & TypeKey
+                        For CategoryIndex = 0 To UltraTree1.Nodes.Count - 1
+                            For TypeIndex = 0 To UltraTree1.Nodes.Item(CategoryIndex).Nodes.Count - 1
+                                If Trim(UCase(UltraTree1.Nodes.Item(CategoryIndex).Nodes.Item(TypeIndex).Key)) = Trim(UCase(TypeKey)) Then
+                                    UltraTree1.Nodes.Item(CategoryIndex).Expanded = True
+                                    UltraTree1.ActiveNode = UltraTree1.Nodes.Item(CategoryIndex).Nodes.Item(TypeIndex)
+                                    UltraTree1.Nodes.Item(CategoryIndex).Nodes.Item(TypeIndex).Selected = True
+                                    ' Stops at the first node whose key matches column 3; the
+                                    ' match ignores case and surrounding spaces.
                                     Exit Sub
                                 End If
                             Next
@@ -498,14 +498,14 @@ Partial Public Class DisplayGradeII
     End Sub
 
     Private Sub LoadTabs()
-        Dim z1 As Short
+        Dim FileNum As Short
         Dim recnum As Long
-        Dim z0 As Long
+        Dim TextRecNum As Long
 
         'this is just a temporary routine to load up the tabs
         Try
-            z1 = 28
-            FileOpen(z1, Trim(MainDir) & "PrintGrades.txt", OpenMode.Output, OpenAccess.Default)
+            FileNum = 28
+            FileOpen(FileNum, Trim(MainDir) & "PrintGrades.txt", OpenMode.Output, OpenAccess.Default)
             ' Records come in blocks of 30 starting at record 3: the header holds GRSubType
             ' "Parent: Child" and its GRText, followed by 29 text records. With recnum 3, records
             ' 4 to 32 fill GradingText(1) to (29), and the next header is record 33.
@@ -515,19 +515,18 @@ Partial Public Class DisplayGradeII
                 If Trim(DBGraRecord.GRSubType) = Trim(UltraTree1.ActiveNode.Parent.Text) & ": " & Trim(UltraTree1.ActiveNode.Text) Then
                     ReDim GradingText(29)
                     GradingText(0) = Trim(DBGraRecord.GRText)
-                    For z0 = recnum + 1 To recnum + 29
-                        DBGradeText.DBFileGet(z0)
+                    For TextRecNum = recnum + 1 To recnum + 29
+                        DBGradeText.DBFileGet(TextRecNum)
                         DBGraRecord = DBGradeText.GradeTextRec
-                        GradingText(z0 - recnum) = Trim(DBGraRecord.GRText)
+                        GradingText(TextRecNum - recnum) = Trim(DBGraRecord.GRText)
                     Next
-                    For z0 = recnum + 29 To recnum + 1 Step -1
-                        DBGradeText.DBFileGet(z0)
+                    For TextRecNum = recnum + 29 To recnum + 1 Step -1
+                        DBGradeText.DBFileGet(TextRecNum)
                         DBGraRecord = DBGradeText.GradeTextRec
-                        GradingText(z0 - recnum) = Trim(DBGraRecord.GRText)
+                        GradingText(TextRecNum - recnum) = Trim(DBGraRecord.GRText)
                         If Trim(DBGraRecord.GRText) <> "-" Then
-                            ' Print writes to file number 28 directly, so z1 must stay 28. Entries
-                            ' whose text is "-" are left out of PrintGrades.txt.
-                            Print(28, GradeNames(CInt(Val(DBGraRecord.GRGrade))) & Chr(13) & Chr(10) & Trim(DBGraRecord.GRText) & Chr(13) & Chr(10))
+                            ' Entries whose text is "-" are left out of PrintGrades.txt.
+                            Print(FileNum, GradeNames(CInt(Val(DBGraRecord.GRGrade))) & Chr(13) & Chr(10) & Trim(DBGraRecord.GRText) & Chr(13) & Chr(10))
                         End If
                     Next
                     ' Only the first block whose subtype matches the selected node is used.
@@ -536,20 +535,20 @@ Partial Public Class DisplayGradeII
             Next
 
 
-            FileClose(z1)
+            FileClose(FileNum)
 
         Catch ex As Exception
             ' Closes the file on failure too, so number 28 is free for the next call.
-            FileClose(z1)
+            FileClose(FileNum)
 
         End Try
 
     End Sub
 
     Private Sub LoadTabsFromArray(ByVal firstGrade As String, ByVal secondGrade As String)
-        Dim z0 As Long, xcnt As Integer, GradeType As String
+        Dim RecNum As Long, MatchCount As Integer, GradeType As String
         Try
-            xcnt = 0
+            MatchCount = 0
             ' Labels are cleared first so a grade with no record shows blank instead of the
             ' previous text.
             ULSelectedGrade.Text = ""
@@ -561,27 +560,27 @@ Partial Public Class DisplayGradeII
                 GradeType = "Reverse"
             End If
             ' The scan starts at record 4; records before that are not read here.
-            For z0 = 4 To DBGradeText.DBInfo.DBNumRecords - 1
-                DBGradeText.DBFileGet(z0)
+            For RecNum = 4 To DBGradeText.DBInfo.DBNumRecords - 1
+                DBGradeText.DBFileGet(RecNum)
                 DBGraRecord = DBGradeText.GradeTextRec
                 If Trim(DBGraRecord.GRRecordType) = "Sheldon" And UCase(Trim(DBGraRecord.GRGrade)) = firstGrade Then
                     ULSelectedGrade.Text = Trim(DBGraRecord.GRText)
-                    xcnt = xcnt + 1
+                    MatchCount = MatchCount + 1
                 End If
                 If Trim(DBGraRecord.GRRecordType) = "Sheldon" And UCase(Trim(DBGraRecord.GRGrade)) = secondGrade Then
                     ULHigherGrade.Text = Trim(DBGraRecord.GRText)
-                    xcnt = xcnt + 1
+                    MatchCount = MatchCount + 1
                 End If
                 ' Sheldon records above are matched for any coin type, but GradeCom records must
-                ' also match the selected category, type and side. xcnt counts matches, not
+                ' also match the selected category, type and side. MatchCount counts matches, not
                 ' distinct labels, so duplicate records can end the scan early, and a later match
                 ' overwrites an earlier label's text.
                 If Trim(DBGraRecord.GRCategory) = SelectedCategory And Trim(DBGraRecord.GRMainTypeDenomination) = SelectedType And GradeType = Trim(DBGraRecord.GRSide) Then
                     If Trim(DBGraRecord.GRRecordType) = "GradeCom" And UCase(Trim(DBGraRecord.GRGrade)) = firstGrade And UCase(Trim(DBGraRecord.GRGradeCompare)) = secondGrade Then
                         ULCompare.Text = Trim(DBGraRecord.GRText)
-                        xcnt = xcnt + 1
+                        MatchCount = MatchCount + 1
                     End If
-                    If xcnt >= 3 Then Exit For
+                    If MatchCount >= 3 Then Exit For
 
                 End If
             Next
