@@ -31,9 +31,7 @@ Partial Public Class DisplayGradeII
         Next Index
     End Sub
     Private Sub UBReadNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim k As Long
         Dim Index As Long
-        Dim Count As Long
 
         ' Every slot starts as "-". GradingText stays Nothing until this runs, so the 30-grade add
         ' and modify depend on it running first.
@@ -42,13 +40,11 @@ Partial Public Class DisplayGradeII
             GradingText(Index) = "-"
         Next Index
 
-        k = 0
-        ' Positions 0 to 29 hold one grade text each, and k always equals Index.
-        For Index = 0 To 0 + 29
+        ' Positions 0 to 29 hold one grade text each.
+        For Index = 0 To 29
             NewDBGradeText.DBFileGet(Index)
             DBGraRecord = NewDBGradeText.GradeTextRec
-            GradingText(k) = Trim(DBGraRecord.GRText)
-            k = k + 1
+            GradingText(Index) = Trim(DBGraRecord.GRText)
         Next Index
         ' The category comes from the last record read, position 29.
         UTECategory.Text = Trim(DBGraRecord.GRSubType)
@@ -58,18 +54,14 @@ Partial Public Class DisplayGradeII
     End Sub
     Private Sub UBModifyNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
-        Dim k As Long
         Dim Index As Long
-        Dim tempstring As String
-        k = 0
         DBGraRecord.GRSubType = Trim(UTECategory.Text)
         ' Overwrites positions 0 to 29 in place, and each grade is set equal to its position.
-        For Index = 0 To 0 + 29
+        For Index = 0 To 29
             DBGraRecord.GRSubType = Trim(UTECategory.Text)
-            DBGraRecord.GRText = GradingText(k)
-            DBGraRecord.GRGrade = k
+            DBGraRecord.GRText = GradingText(Index)
+            DBGraRecord.GRGrade = Index
             NewDBGradeText.DBFilePut(Index, DBGraRecord)
-            k = k + 1
         Next
         UTECategory.Text = Trim(DBGraRecord.GRSubType)
 
@@ -283,7 +275,6 @@ Partial Public Class DisplayGradeII
     Private Sub UBDeleteRecord_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UBDeleteRecord.Click
         Dim RecNum As Long
         Dim Index As Long
-        Dim Count As Long
 
         If SelectedAdminRow >= 0 Then
 
@@ -348,7 +339,6 @@ Partial Public Class DisplayGradeII
 
     Private Sub UBExport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UBExport.Click
         Dim ioFile As StreamWriter
-        Dim fname As String
         Dim Index As Long
         Dim RecString As String
         ' The file is overwritten, not appended to. Although it is named .csv, its fields are
