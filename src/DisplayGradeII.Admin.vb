@@ -357,16 +357,16 @@ Partial Public Class DisplayGradeII
 
             RecString = ""
 
-            RecString = RecString & Trim(DBGraRecord.GRRecordType) & Chr(9)
-            RecString = RecString & Trim(DBGraRecord.GRSide) & Chr(9)
-            RecString = RecString & Trim(DBGraRecord.GRCategory) & Chr(9)
-            RecString = RecString & Trim(DBGraRecord.GRMainTypeDenomination) & Chr(9)
+            RecString = RecString & Trim(DBGraRecord.GRRecordType) & vbTab
+            RecString = RecString & Trim(DBGraRecord.GRSide) & vbTab
+            RecString = RecString & Trim(DBGraRecord.GRCategory) & vbTab
+            RecString = RecString & Trim(DBGraRecord.GRMainTypeDenomination) & vbTab
             ' GRSubType is exported here even though the grid does not show it.
-            RecString = RecString & Trim(DBGraRecord.GRSubType) & Chr(9)
-            RecString = RecString & Trim(DBGraRecord.GRGrade) & Chr(9)
-            RecString = RecString & Trim(DBGraRecord.GRGradeCompare) & Chr(9)
-            RecString = RecString & Trim(DBGraRecord.GRText) & Chr(9)
-            RecString = RecString & Trim(DBGraRecord.GRFileName) & Chr(9)
+            RecString = RecString & Trim(DBGraRecord.GRSubType) & vbTab
+            RecString = RecString & Trim(DBGraRecord.GRGrade) & vbTab
+            RecString = RecString & Trim(DBGraRecord.GRGradeCompare) & vbTab
+            RecString = RecString & Trim(DBGraRecord.GRText) & vbTab
+            RecString = RecString & Trim(DBGraRecord.GRFileName) & vbTab
             ioFile.WriteLine(RecString)
         Next Index
         ioFile.Close()

@@ -526,7 +526,7 @@ Partial Public Class DisplayGradeII
                         GradingText(TextRecNum - recnum) = Trim(DBGraRecord.GRText)
                         If Trim(DBGraRecord.GRText) <> "-" Then
                             ' Entries whose text is "-" are left out of PrintGrades.txt.
-                            Print(FileNum, GradeNames(CInt(Val(DBGraRecord.GRGrade))) & Chr(13) & Chr(10) & Trim(DBGraRecord.GRText) & Chr(13) & Chr(10))
+                            Print(FileNum, GradeNames(CInt(Val(DBGraRecord.GRGrade))) & vbCrLf & Trim(DBGraRecord.GRText) & vbCrLf)
                         End If
                     Next
                     ' Only the first block whose subtype matches the selected node is used.
