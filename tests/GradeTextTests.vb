@@ -1,5 +1,5 @@
 ''' <summary>
-''' The rules of the grade-text database that the administration jobs rest on.
+''' The rules of the grade-text database that the administration panel rests on.
 ''' </summary>
 Public Class GradeTextTests
     Private Shared Function Opened(ByVal MainDir As String) As GradeText.GradeText

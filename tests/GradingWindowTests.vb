@@ -1,7 +1,7 @@
 ''' <summary>
-''' One test a job of the grading window, through the real window as the example opens it.
+''' The grading window as a user works it, opened as the example opens it.
 ''' </summary>
-Public Class WindowJobs
+Public Class GradingWindowTests
     Private Const Collector As String = "Collector Coins 1850-1964"
 
     <Fact>
