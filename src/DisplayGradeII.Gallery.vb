@@ -546,7 +546,7 @@ Partial Public Class DisplayGradeII
     End Sub
 
     Private Sub LoadTabsFromArray(ByVal firstGrade As String, ByVal secondGrade As String)
-        Dim RecNum As Long, MatchCount As Integer, GradeType As String
+        Dim RecNum As Long, MatchCount As Integer, Side As String
         Try
             MatchCount = 0
             ' Labels are cleared first so a grade with no record shows blank instead of the
@@ -555,9 +555,9 @@ Partial Public Class DisplayGradeII
             ULHigherGrade.Text = ""
             ULCompare.Text = ""
             If UOptSide.Value = 0 Then
-                GradeType = "Obverse"
+                Side = "Obverse"
             Else
-                GradeType = "Reverse"
+                Side = "Reverse"
             End If
             ' The scan starts at record 4; records before that are not read here.
             For RecNum = 4 To DBGradeText.DBInfo.DBNumRecords - 1
@@ -575,7 +575,7 @@ Partial Public Class DisplayGradeII
                 ' also match the selected category, type and side. MatchCount counts matches, not
                 ' distinct labels, so duplicate records can end the scan early, and a later match
                 ' overwrites an earlier label's text.
-                If Trim(DBGraRecord.GRCategory) = SelectedCategory And Trim(DBGraRecord.GRMainTypeDenomination) = SelectedType And GradeType = Trim(DBGraRecord.GRSide) Then
+                If Trim(DBGraRecord.GRCategory) = SelectedCategory And Trim(DBGraRecord.GRMainTypeDenomination) = SelectedType And Side = Trim(DBGraRecord.GRSide) Then
                     If Trim(DBGraRecord.GRRecordType) = "GradeCom" And UCase(Trim(DBGraRecord.GRGrade)) = firstGrade And UCase(Trim(DBGraRecord.GRGradeCompare)) = secondGrade Then
                         ULCompare.Text = Trim(DBGraRecord.GRText)
                         MatchCount = MatchCount + 1
